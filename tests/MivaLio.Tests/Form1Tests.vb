@@ -49,10 +49,11 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub PowerShellButtonsStartTheirScripts()
-        Form.App_Install.PerformClick()
-        Assert.True(WaitFor(Function() LogLines().Any(Function(l) l.StartsWith("powershell -File") AndAlso l.Contains("wingetup.ps1"))))
-        Form.WinUp.PerformClick()
-        Assert.True(WaitFor(Function() LogLines().Any(Function(l) l.StartsWith("powershell -File") AndAlso l.Contains("WinUp.ps1"))))
+        Dim buttons = New Dictionary(Of Button, String) From {{Form.App_Install, "wingetup.ps1"}, {Form.WinUp, "WinUp.ps1"}}
+        For Each pair In buttons
+            pair.Key.PerformClick()
+            Assert.True(WaitFor(Function() LogLines().Any(Function(l) l.StartsWith("powershell -File") AndAlso l.Contains(pair.Value))), pair.Value & " did not run")
+        Next
     End Sub
 
     <Fact>
